@@ -31,6 +31,7 @@ Public Class MediaEventTests
 
     ' An event whose write closes each batch: MediaName writes the MediaName variable, 13.
     Private Const Marker As String = "Test;0;MediaName;done"
+    Private Const MarkerWrite As String = "WriteVariableString 13 = done"
 
     Private ReadOnly server As IPSymconStandIn
     Private ReadOnly feed As New LineFeed
@@ -58,11 +59,11 @@ Public Class MediaEventTests
         While Date.Now < deadline
             Application.DoEvents()
             If server.Printed.TryTake(printed, 20) Then
-                If printed = "WriteVariableString 13 = done" Then Exit While
+                If printed = MarkerWrite Then Exit While
                 result.Add(printed)
             End If
         End While
-        Assert.Equal("WriteVariableString 13 = done", printed)
+        Assert.Equal(MarkerWrite, printed)
         Return result.ToArray()
     End Function
 
