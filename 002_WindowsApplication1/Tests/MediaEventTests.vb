@@ -78,6 +78,12 @@ Public Class MediaEventTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyVariableIdSkipsOnlyItsOwnWrite()
+        Box(form, "txtMedium").Text = ""
+        Assert.Equal({"WriteVariableBoolean 11 = false", "WriteVariableString 13 = ", "WriteVariableString 14 = "}, Writes("TV;2;SessionEnd;"))
+    End Sub
+
+    <Fact>
     Public Sub MediaNameAndCurrentPictureSetTheMediaName()
         Assert.Equal({"WriteVariableString 13 = Song", "WriteVariableString 13 = Beach.jpg"}, Writes("Music;3;MediaName;Song", "Pictures;4;CurrentPicture;Beach.jpg"))
     End Sub

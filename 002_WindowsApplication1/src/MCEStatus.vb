@@ -17,43 +17,43 @@ Public Class MCEStatus
             Case "MediaControl"
                 If e.Value.ToString = "Play" Then
                     'MediaPlaying
-                    IPSVariablen.WriteVariableBoolean(CType(Me.txtStatus.Text, UInt16), True)
+                    WriteBoolean(Me.txtStatus, True)
                     ' Play also writes the medium, so it is set even if no SessionStart event came
                     ' first.
-                    IPSVariablen.WriteVariableString(CType(Me.txtMedium.Text, UInt16), e.Session.ToString)
+                    WriteString(Me.txtMedium, e.Session.ToString)
                 Else
-                    IPSVariablen.WriteVariableBoolean(CType(Me.txtStatus.Text, UInt16), False)
+                    WriteBoolean(Me.txtStatus, False)
                     'MediaPaused/Stopped
                 End If
 
             Case "SessionStart"
-                IPSVariablen.WriteVariableString(CType(Me.txtMedium.Text, UInt16), e.Session.ToString)
+                WriteString(Me.txtMedium, e.Session.ToString)
                 'MediaSessionStart
 
             Case "SessionEnd" 'End of Session
-                IPSVariablen.WriteVariableBoolean(CType(Me.txtStatus.Text, UInt16), False)
-                IPSVariablen.WriteVariableString(CType(Me.txtMedium.Text, UInt16), "")
-                IPSVariablen.WriteVariableString(CType(Me.txtMediaName.Text, UInt16), "")
+                WriteBoolean(Me.txtStatus, False)
+                WriteString(Me.txtMedium, "")
+                WriteString(Me.txtMediaName, "")
                 ' Session end resets all four variables so no stale title or channel stays on the
                 ' server.
-                IPSVariablen.WriteVariableString(CType(Me.txtChannel.Text, UInt16), "")
+                WriteString(Me.txtChannel, "")
                 'MediaSessionEND
 
             Case "MediaName"
                 'Media Title
-                IPSVariablen.WriteVariableString(CType(Me.txtMediaName.Text, UInt16), e.Value.ToString)
+                WriteString(Me.txtMediaName, e.Value.ToString)
                 'MediaTitle
             Case "CurrentPicture"
                 ' Pictures share the MediaName variable with titles.
-                IPSVariablen.WriteVariableString(CType(Me.txtMediaName.Text, UInt16), e.Value.ToString)
+                WriteString(Me.txtMediaName, e.Value.ToString)
                 'CurrentPicture
             Case "TrackNumber"
                 If e.Session.ToString = "TV" Then
                     'TV Channel
-                    IPSVariablen.WriteVariableString(CType(Me.txtChannel.Text, UInt16), e.Value.ToString)
+                    WriteString(Me.txtChannel, e.Value.ToString)
                 Else
                     ' Outside TV the track number is not a channel, so the channel is blanked.
-                    IPSVariablen.WriteVariableString(CType(Me.txtChannel.Text, UInt16), "")
+                    WriteString(Me.txtChannel, "")
                 End If
 
             ' TrackTime is ignored here and kept out of the log below.
@@ -70,6 +70,20 @@ Public Class MCEStatus
         End If
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Writes the value to the variable whose id the box holds (WriteString likewise). A box that
+    ''' holds no id, empty on the first run or not a number, skips only its own write.
+    ''' </summary>
+    Private Sub WriteBoolean(ByVal variable As System.Windows.Forms.TextBox, ByVal value As Boolean)
+        Dim id As UInt16
+        If UInt16.TryParse(variable.Text, id) Then IPSVariablen.WriteVariableBoolean(id, value)
+    End Sub
+
+    Private Sub WriteString(ByVal variable As System.Windows.Forms.TextBox, ByVal value As String)
+        Dim id As UInt16
+        If UInt16.TryParse(variable.Text, id) Then IPSVariablen.WriteVariableString(id, value)
     End Sub
 
     Public Sub New()
