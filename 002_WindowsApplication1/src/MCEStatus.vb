@@ -10,7 +10,6 @@ Public Class MCEStatus
     ''' </summary>
     Private Sub ms_OnMSASEvent(ByVal sender As System.Object, ByVal e As Microsoft.MediaCenter.Samples.MediaState.MediaStatusEventArgs) Handles ms.OnMSASEvent
 
-        Dim s As String = ""
         Select Case e.Tag.ToString
 
             'Media Control
