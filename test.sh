@@ -6,6 +6,6 @@ bash install.sh
 dotnet build MCEStatus.slnx
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 xvfb-run -a mono "$runner" \
-  001_WindowsApplication1IIPSVariableM/Tests/bin/Debug/net48/WindowsApplication1IIPSVariableM.Tests.dll \
-  002_WindowsApplication1/Tests/bin/Debug/net48/WindowsApplication1.Tests.dll \
+  WindowsApplication1.IIPSVariableManager/Tests/bin/Debug/net48/WindowsApplication1IIPSVariableM.Tests.dll \
+  WindowsApplication1/Tests/bin/Debug/net48/WindowsApplication1.Tests.dll \
   -parallel none -noshadow < /dev/null
